@@ -193,5 +193,6 @@ Public Class Dialog1
         Riga31A.Text = ""
         Riga32DA.Text = ""
         Riga32A.Text = ""
+        Riga33DA.Text = ""
     End Sub
 End Class
